@@ -1,0 +1,24 @@
+Module Module1
+    'Testa se o Sistema é 32 bit ou 64bit
+    Function GetWindowsRunningMode() As Integer
+        ' IntPtr.Size gives the process's bitness, not Windows': a 32-bit process on 64-bit
+        ' Windows returns 32. Any other size gives 0.
+        If IntPtr.Size = 8 Then
+            Return 64
+        ElseIf IntPtr.Size = 4 Then
+            Return 32
+        Else
+            Return 0
+        End If
+    End Function
+
+    Public os As Integer = 0
+
+    'Criação de variável pública para guardar o Sist.Operativo
+    Public mySO As String
+    'Criação de variável pública para guardar o Link de Download do Controlador para poder instalar o leitor
+    Public myDC As String
+    'Criação de uma variável para verificar qual dos bits é que foi selecionado. A solução encontrada foi colocar a Transição deste Botão Opacidade 100%.
+    Public botao32 As Object
+    Public botao64 As Object
+End Module
