@@ -26,7 +26,7 @@ Public Class passo1
         Me.Top = (Screen.PrimaryScreen.WorkingArea.Height - Me.Height) / 2
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Friend Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim title, msg As String
         Dim response As DialogResult
         msg = "Pretende sair do Assistente de Instalação?"
