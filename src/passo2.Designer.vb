@@ -26,6 +26,11 @@ Partial Class passo2
         Me.btnanterior2 = New System.Windows.Forms.Button
         Me.btnconcluir2 = New System.Windows.Forms.Button
         Me.btncancelar2 = New System.Windows.Forms.Button
+        Me.lblso = New System.Windows.Forms.Label
+        Me.btn32bits = New System.Windows.Forms.Button
+        Me.btn64bits = New System.Windows.Forms.Button
+        Me.lbllink = New System.Windows.Forms.Label
+        Me.txtlink = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
         'lblpasso2
@@ -75,6 +80,56 @@ Partial Class passo2
         Me.btncancelar2.Text = "Cancelar"
         Me.btncancelar2.UseVisualStyleBackColor = False
         '
+        'lblso
+        '
+        Me.lblso.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblso.Location = New System.Drawing.Point(40, 82)
+        Me.lblso.Name = "lblso"
+        Me.lblso.Size = New System.Drawing.Size(484, 20)
+        Me.lblso.TabIndex = 4
+        Me.lblso.Text = "Sistema Operativo:"
+        '
+        'btn32bits
+        '
+        Me.btn32bits.BackColor = System.Drawing.Color.Transparent
+        Me.btn32bits.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btn32bits.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn32bits.Location = New System.Drawing.Point(40, 122)
+        Me.btn32bits.Name = "btn32bits"
+        Me.btn32bits.Size = New System.Drawing.Size(73, 27)
+        Me.btn32bits.TabIndex = 5
+        Me.btn32bits.Text = "32 bits"
+        Me.btn32bits.UseVisualStyleBackColor = False
+        '
+        'btn64bits
+        '
+        Me.btn64bits.BackColor = System.Drawing.Color.Transparent
+        Me.btn64bits.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btn64bits.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn64bits.Location = New System.Drawing.Point(126, 122)
+        Me.btn64bits.Name = "btn64bits"
+        Me.btn64bits.Size = New System.Drawing.Size(73, 27)
+        Me.btn64bits.TabIndex = 6
+        Me.btn64bits.Text = "64 bits"
+        Me.btn64bits.UseVisualStyleBackColor = False
+        '
+        'lbllink
+        '
+        Me.lbllink.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbllink.Location = New System.Drawing.Point(40, 174)
+        Me.lbllink.Name = "lbllink"
+        Me.lbllink.Size = New System.Drawing.Size(484, 20)
+        Me.lbllink.TabIndex = 7
+        Me.lbllink.Text = "Link de Download do Controlador:"
+        '
+        'txtlink
+        '
+        Me.txtlink.Location = New System.Drawing.Point(40, 199)
+        Me.txtlink.Name = "txtlink"
+        Me.txtlink.ReadOnly = True
+        Me.txtlink.Size = New System.Drawing.Size(484, 20)
+        Me.txtlink.TabIndex = 8
+        '
         'passo2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -85,6 +140,11 @@ Partial Class passo2
         Me.Controls.Add(Me.btnanterior2)
         Me.Controls.Add(Me.btnconcluir2)
         Me.Controls.Add(Me.btncancelar2)
+        Me.Controls.Add(Me.lblso)
+        Me.Controls.Add(Me.btn32bits)
+        Me.Controls.Add(Me.btn64bits)
+        Me.Controls.Add(Me.lbllink)
+        Me.Controls.Add(Me.txtlink)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Name = "passo2"
@@ -97,4 +157,9 @@ Partial Class passo2
     Friend WithEvents btnanterior2 As System.Windows.Forms.Button
     Friend WithEvents btnconcluir2 As System.Windows.Forms.Button
     Friend WithEvents btncancelar2 As System.Windows.Forms.Button
+    Friend WithEvents lblso As System.Windows.Forms.Label
+    Friend WithEvents btn32bits As System.Windows.Forms.Button
+    Friend WithEvents btn64bits As System.Windows.Forms.Button
+    Friend WithEvents lbllink As System.Windows.Forms.Label
+    Friend WithEvents txtlink As System.Windows.Forms.TextBox
 End Class

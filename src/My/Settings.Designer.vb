@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/controlador32")> _
+        Public ReadOnly Property LinkControlador32() As String
+            Get
+                Return CType(Me("LinkControlador32"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/controlador64")> _
+        Public ReadOnly Property LinkControlador64() As String
+            Get
+                Return CType(Me("LinkControlador64"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -93,4 +93,28 @@ Public Class PassosTests
         Forms.passo2.btncancelar2.PerformClick()
         Assert.True(p1.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub Passo2_EscolheOsBitsDoSistemaESeuLink_OutroBotaoTroca()
+        Dim p1 = Iniciar()
+        p1.btnseguinte1.PerformClick()
+        Dim p2 = Forms.passo2, links = BraveVik.My.MySettings.Default
+        Assert.Equal(BraveVik.Module1.GetWindowsRunningMode(), BraveVik.Module1.os)
+        Dim de64 As Boolean = BraveVik.Module1.os = 64
+        Dim escolhido = If(de64, p2.btn64bits, p2.btn32bits), outro = If(de64, p2.btn32bits, p2.btn64bits)
+        Assert.True(escolhido.Font.Bold)
+        Assert.False(outro.Font.Bold)
+        Assert.Equal(If(de64, links.LinkControlador64, links.LinkControlador32), BraveVik.Module1.myDC)
+        Assert.Equal(BraveVik.Module1.myDC, p2.txtlink.Text)
+        outro.PerformClick()
+        Assert.Equal(Of Object)(de64, BraveVik.Module1.botao32)
+        Assert.Equal(Of Object)(Not de64, BraveVik.Module1.botao64)
+        Assert.True(outro.Font.Bold)
+        Assert.False(escolhido.Font.Bold)
+        Assert.Equal(If(de64, links.LinkControlador32, links.LinkControlador64), BraveVik.Module1.myDC)
+        p2.btnanterior2.PerformClick()
+        p1.btnseguinte1.PerformClick()
+        Assert.True(outro.Font.Bold)
+        Assert.Equal(If(de64, links.LinkControlador32, links.LinkControlador64), p2.txtlink.Text)
+    End Sub
 End Class
