@@ -1,9 +1,9 @@
 Module Module1
     'Testa se o Sistema é 32 bit ou 64bit
     Function GetWindowsRunningMode() As Integer
-        ' IntPtr.Size gives the process's bitness, not Windows': a 32-bit process on 64-bit
-        ' Windows returns 32. Any other size gives 0.
-        If IntPtr.Size = 8 Then
+        ' Asks Windows itself, so a 32-bit process on 64-bit Windows still gets 64; on 32-bit
+        ' Windows the process is 32-bit too (IntPtr.Size 4). Any other size gives 0.
+        If Environment.Is64BitOperatingSystem Then
             Return 64
         ElseIf IntPtr.Size = 4 Then
             Return 32
